@@ -1,0 +1,95 @@
+Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Public Sub New()
+        MyBase.New()
+
+        'This call is required by the Windows Form Designer.
+        InitializeComponent()
+
+        'Add any initialization after the InitializeComponent() call
+
+    End Sub
+
+    Private Sub SaleForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+    End Sub
+
+
+    Private Sub txtReference_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtReference.TextChanged
+
+        ' Runs on every keystroke, so clearing the box also warns.
+        If IsNumeric(txtReference.Text) = False Then
+            MsgBox("Enter numeric values only")
+        End If
+
+    End Sub
+
+    Private Sub ListBox1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.ValueChanged
+
+    End Sub
+
+    Private Sub txtWeight_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtWeight.TextChanged
+
+        If IsNumeric(txtWeight.Text) = False Then
+            MsgBox("Enter numeric values only")
+        End If
+
+    End Sub
+
+    Private Sub txtQuantity_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtQuantity.TextChanged
+
+        If IsNumeric(txtQuantity.Text) = False Then
+            MsgBox("Enter numeric values only")
+        End If
+
+    End Sub
+
+    Private Sub ListBox2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox2.ValueChanged
+
+    End Sub
+
+
+    Private Sub txtBuyPrice_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtBuying.TextChanged
+
+        If IsNumeric(txtBuying.Text) = False Then
+            MsgBox("Enter numeric values only")
+        End If
+
+    End Sub
+
+
+    Private Sub txtSale_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSale.TextChanged
+
+        If IsNumeric(txtSale.Text) = False Then
+            MsgBox("Enter numeric values only")
+        End If
+
+    End Sub
+
+    Private Sub mnuOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuOpen.Click
+
+        Dim RF As New ReportForm
+        RF.ShowDialog()
+
+    End Sub
+
+
+    Private Sub BtnPurchase_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPurchase.Click
+
+        ' CInt rounds halves to even ("12.5" gives 12, "13.5" gives 14) and throws on empty or
+        ' non-numeric text, since the warnings below do not block this handler. Padding only
+        ' widens: 42 becomes "000042", but 1234567 keeps all seven digits. Each assignment raises
+        ' that box's TextChanged check again.
+        txtReference.Text = Format(CInt(txtReference.Text), "000000")
+        ' The designer limits this control to 1 to 6, so one digit always fits.
+        ListBox1.Text = Format(ListBox1.Text, "0")
+        txtWeight.Text = Format(CInt(txtWeight.Text), "0000")
+        txtQuantity.Text = Format(CInt(txtQuantity.Text), "0000")
+        ' The designer limits this control to 1 to 2.
+        ListBox2.Text = Format(ListBox2.Text, "0")
+        txtBuying.Text = Format(CInt(txtBuying.Text), "0000")
+        txtSale.Text = Format(CInt(txtSale.Text), "0000")
+
+    End Sub
+End Class
