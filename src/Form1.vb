@@ -83,11 +83,11 @@ Public Class Form1
         ' that box's TextChanged check again.
         txtReference.Text = Format(CInt(txtReference.Text), "000000")
         ' The designer limits this control to 1 to 6, so one digit always fits.
-        ListBox1.Text = Format(ListBox1.Text, "0")
+        ListBox1.Text = Format(CInt(ListBox1.Text), "0")
         txtWeight.Text = Format(CInt(txtWeight.Text), "0000")
         txtQuantity.Text = Format(CInt(txtQuantity.Text), "0000")
         ' The designer limits this control to 1 to 2.
-        ListBox2.Text = Format(ListBox2.Text, "0")
+        ListBox2.Text = Format(CInt(ListBox2.Text), "0")
         txtBuying.Text = Format(CInt(txtBuying.Text), "0000")
         txtSale.Text = Format(CInt(txtSale.Text), "0000")
 
