@@ -1,3 +1,5 @@
+Imports System.Drawing.Printing
+
 Public Class ReportWindowTests
 
     <Fact>
@@ -17,6 +19,39 @@ Public Class ReportWindowTests
                        WaitForChange(report.LblDateTime, shown)
                    End Sub)
     End Sub
+
+    <Fact>
+    Public Sub PrintPreviewRendersAShortReportOnOnePage()
+        OpenReport(Sub(report)
+                       report.RichTextBox1.Text = "Apples 12" & vbLf & "Pears 4"
+                       Answer(Sub() report.MenuItem3.PerformClick(),
+                              Sub(preview)
+                                  Assert.Same(report.PrintPreviewDialog1, preview)
+                                  Assert.Equal(1, Pages(report.PrintDocument1))
+                              End Sub)
+                   End Sub)
+    End Sub
+
+    ' Print... opens the same preview; printing from it renders the document once more.
+    <Fact>
+    Public Sub PrintRendersALongReportOnTwoPagesEachTime()
+        OpenReport(Sub(report)
+                       report.RichTextBox1.Text = String.Join(vbLf, Enumerable.Range(1, 70).Select(Function(i) "Line " & i))
+                       Answer(Sub() report.MenuItem4.PerformClick(),
+                              Sub(preview)
+                                  Assert.Same(report.PrintPreviewDialog1, preview)
+                                  Assert.Equal(2, Pages(report.PrintDocument1))
+                                  Assert.Equal(2, Pages(report.PrintDocument1))
+                              End Sub)
+                   End Sub)
+    End Sub
+
+    Private Shared Function Pages(ByVal document As PrintDocument) As Integer
+        Dim controller As New PreviewPrintController
+        document.PrintController = controller
+        document.Print()
+        Return controller.GetPreviewPageInfo().Length
+    End Function
 
     ' Lets the window run until the label shows other text than before, for at most two seconds.
     Private Shared Function WaitForChange(ByVal label As Label, ByVal before As String) As String
