@@ -84,7 +84,7 @@ Partial Public Class ReportForm
     End Sub
 
     Private Sub SaveFileDialog1_FileOk(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog1.FileOk
-
+        RichTextBox1.SaveFile(SaveFileDialog1.FileName, RichTextBoxStreamType.PlainText)
     End Sub
 
     Private Sub PrintPreviewDialog1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrintPreviewDialog1.Load
@@ -92,6 +92,6 @@ Partial Public Class ReportForm
     End Sub
 
     Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
-
+        SaveFileDialog1.ShowDialog()
     End Sub
 End Class

@@ -1,4 +1,5 @@
 Imports System.Drawing.Printing
+Imports System.IO
 
 Public Class ReportWindowTests
 
@@ -44,6 +45,24 @@ Public Class ReportWindowTests
                                   Assert.Equal(2, Pages(report.PrintDocument1))
                               End Sub)
                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SaveWritesTheReportToTheFileGivenAndCancelWritesNone()
+        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".txt")
+        OpenReport(Sub(report)
+                       report.RichTextBox1.Text = "Apples 12" & vbLf & "Pears 4"
+                       Answer(Sub() report.MenuItem2.PerformClick(), Sub(dialog) GiveName(dialog, path, dialog.CancelButton))
+                       Assert.False(File.Exists(path))
+                       Answer(Sub() report.MenuItem2.PerformClick(), Sub(dialog) GiveName(dialog, path, dialog.AcceptButton))
+                   End Sub)
+        Assert.Equal({"Apples 12", "Pears 4"}, File.ReadAllLines(path))
+        File.Delete(path)
+    End Sub
+
+    Private Shared Sub GiveName(ByVal dialog As Form, ByVal path As String, ByVal button As IButtonControl)
+        Descendants(dialog).OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
+        button.PerformClick()
     End Sub
 
     Private Shared Function Pages(ByVal document As PrintDocument) As Integer
