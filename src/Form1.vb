@@ -71,16 +71,23 @@ Public Class Form1
 
         Dim RF As New ReportForm
         RF.ShowDialog()
+        RF.Dispose()
 
     End Sub
 
 
     Private Sub BtnPurchase_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPurchase.Click
 
-        ' CInt rounds halves to even ("12.5" gives 12, "13.5" gives 14) and throws on empty or
-        ' non-numeric text, since the warnings below do not block this handler. Padding only
-        ' widens: 42 becomes "000042", but 1234567 keeps all seven digits. Each assignment raises
-        ' that box's TextChanged check again.
+        ' The warnings above do not block this handler, so empty or non-numeric text is refused
+        ' here, before any box is changed.
+        If Not (IsNumeric(txtReference.Text) And IsNumeric(txtWeight.Text) And IsNumeric(txtQuantity.Text) _
+                And IsNumeric(txtBuying.Text) And IsNumeric(txtSale.Text)) Then
+            MsgBox("Enter numeric values only")
+            Exit Sub
+        End If
+        ' CInt rounds halves to even ("12.5" gives 12, "13.5" gives 14); the prices keep their
+        ' pence. Padding only widens: 42 becomes "000042", but 1234567 keeps all seven digits.
+        ' Each assignment raises that box's TextChanged check again.
         txtReference.Text = Format(CInt(txtReference.Text), "000000")
         ' The designer limits this control to 1 to 6, so one digit always fits.
         ListBox1.Text = Format(CInt(ListBox1.Text), "0")
@@ -88,8 +95,8 @@ Public Class Form1
         txtQuantity.Text = Format(CInt(txtQuantity.Text), "0000")
         ' The designer limits this control to 1 to 2.
         ListBox2.Text = Format(CInt(ListBox2.Text), "0")
-        txtBuying.Text = Format(CInt(txtBuying.Text), "0000")
-        txtSale.Text = Format(CInt(txtSale.Text), "0000")
+        txtBuying.Text = Format(CDec(txtBuying.Text), "0000.##")
+        txtSale.Text = Format(CDec(txtSale.Text), "0000.##")
 
     End Sub
 End Class

@@ -25,18 +25,19 @@ Public Class PurchaseWindowTests
     End Sub
 
     <Fact>
-    Public Sub PurchasePadsEachNumberAndThrowsOnAnEmptyBox()
+    Public Sub PurchasePadsEachNumberKeepsPenceAndRefusesAnEmptyBox()
         Using form As New Form1
             form.Show()
-            Assert.Throws(Of InvalidCastException)(Sub() form.BtnPurchase.PerformClick())
             form.txtReference.Text = "42"
             form.txtWeight.Text = "12"
             form.txtQuantity.Text = "7"
-            form.txtBuying.Text = "350"
+            form.txtBuying.Text = "3.50"
+            Assert.Equal("Enter numeric values only", Message(Answer(Sub() form.BtnPurchase.PerformClick())))
+            Assert.Equal("42", form.txtReference.Text)
             form.txtSale.Text = "1234"
             form.ListBox2.Value = 2
             form.BtnPurchase.PerformClick()
-            Assert.Equal({"000042", "1", "0012", "0007", "2", "0350", "1234"},
+            Assert.Equal({"000042", "1", "0012", "0007", "2", "0003.5", "1234"},
                          {form.txtReference.Text, form.ListBox1.Text, form.txtWeight.Text, form.txtQuantity.Text,
                           form.ListBox2.Text, form.txtBuying.Text, form.txtSale.Text})
         End Using
