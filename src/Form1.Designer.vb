@@ -20,10 +20,10 @@ Partial Class Form1
     Friend WithEvents MainMenu1 As System.Windows.Forms.MainMenu
     Friend WithEvents MenuItem1 As System.Windows.Forms.MenuItem
     Friend WithEvents txtReference As System.Windows.Forms.TextBox
-    Friend WithEvents ListBox1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nudTypeCode As System.Windows.Forms.NumericUpDown
     Friend WithEvents txtWeight As System.Windows.Forms.TextBox
     Friend WithEvents txtQuantity As System.Windows.Forms.TextBox
-    Friend WithEvents ListBox2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nudCalcMethod As System.Windows.Forms.NumericUpDown
     Friend WithEvents txtSale As System.Windows.Forms.TextBox
     Friend WithEvents LblRefNumber As System.Windows.Forms.Label
     Friend WithEvents LblTypeCode As System.Windows.Forms.Label
@@ -42,20 +42,20 @@ Partial Class Form1
         Me.LblRefNumber = New System.Windows.Forms.Label
         Me.txtReference = New System.Windows.Forms.TextBox
         Me.LblTypeCode = New System.Windows.Forms.Label
-        Me.ListBox1 = New System.Windows.Forms.NumericUpDown
+        Me.nudTypeCode = New System.Windows.Forms.NumericUpDown
         Me.LblWeight = New System.Windows.Forms.Label
         Me.txtWeight = New System.Windows.Forms.TextBox
         Me.LblQuantity = New System.Windows.Forms.Label
         Me.txtQuantity = New System.Windows.Forms.TextBox
         Me.LblCalMeth = New System.Windows.Forms.Label
-        Me.ListBox2 = New System.Windows.Forms.NumericUpDown
+        Me.nudCalcMethod = New System.Windows.Forms.NumericUpDown
         Me.LblBuying = New System.Windows.Forms.Label
         Me.txtBuying = New System.Windows.Forms.TextBox
         Me.LblSale = New System.Windows.Forms.Label
         Me.txtSale = New System.Windows.Forms.TextBox
         Me.BtnPurchase = New System.Windows.Forms.Button
-        CType(Me.ListBox1, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.ListBox2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudTypeCode, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudCalcMethod, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'MainMenu1
@@ -100,15 +100,15 @@ Partial Class Form1
         Me.LblTypeCode.Text = "Type Code"
         Me.LblTypeCode.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'ListBox1
+        'nudTypeCode
         '
-        Me.ListBox1.Location = New System.Drawing.Point(168, 48)
-        Me.ListBox1.Maximum = New Decimal(New Integer() {6, 0, 0, 0})
-        Me.ListBox1.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
-        Me.ListBox1.Name = "ListBox1"
-        Me.ListBox1.Size = New System.Drawing.Size(72, 20)
-        Me.ListBox1.TabIndex = 3
-        Me.ListBox1.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.nudTypeCode.Location = New System.Drawing.Point(168, 48)
+        Me.nudTypeCode.Maximum = New Decimal(New Integer() {6, 0, 0, 0})
+        Me.nudTypeCode.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.nudTypeCode.Name = "nudTypeCode"
+        Me.nudTypeCode.Size = New System.Drawing.Size(72, 20)
+        Me.nudTypeCode.TabIndex = 3
+        Me.nudTypeCode.Value = New Decimal(New Integer() {1, 0, 0, 0})
         '
         'LblWeight
         '
@@ -155,15 +155,15 @@ Partial Class Form1
         Me.LblCalMeth.Text = "Calculation Method"
         Me.LblCalMeth.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'ListBox2
+        'nudCalcMethod
         '
-        Me.ListBox2.Location = New System.Drawing.Point(168, 144)
-        Me.ListBox2.Maximum = New Decimal(New Integer() {2, 0, 0, 0})
-        Me.ListBox2.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
-        Me.ListBox2.Name = "ListBox2"
-        Me.ListBox2.Size = New System.Drawing.Size(72, 20)
-        Me.ListBox2.TabIndex = 9
-        Me.ListBox2.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.nudCalcMethod.Location = New System.Drawing.Point(168, 144)
+        Me.nudCalcMethod.Maximum = New Decimal(New Integer() {2, 0, 0, 0})
+        Me.nudCalcMethod.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.nudCalcMethod.Name = "nudCalcMethod"
+        Me.nudCalcMethod.Size = New System.Drawing.Size(72, 20)
+        Me.nudCalcMethod.TabIndex = 9
+        Me.nudCalcMethod.Value = New Decimal(New Integer() {1, 0, 0, 0})
         '
         'LblBuying
         '
@@ -218,21 +218,21 @@ Partial Class Form1
         Me.Controls.Add(Me.LblSale)
         Me.Controls.Add(Me.txtBuying)
         Me.Controls.Add(Me.LblBuying)
-        Me.Controls.Add(Me.ListBox2)
+        Me.Controls.Add(Me.nudCalcMethod)
         Me.Controls.Add(Me.LblCalMeth)
         Me.Controls.Add(Me.txtQuantity)
         Me.Controls.Add(Me.LblQuantity)
         Me.Controls.Add(Me.txtWeight)
         Me.Controls.Add(Me.LblWeight)
-        Me.Controls.Add(Me.ListBox1)
+        Me.Controls.Add(Me.nudTypeCode)
         Me.Controls.Add(Me.LblTypeCode)
         Me.Controls.Add(Me.txtReference)
         Me.Controls.Add(Me.LblRefNumber)
         Me.Menu = Me.MainMenu1
         Me.Name = "Form1"
         Me.Text = "LordeViks Wholesale"
-        CType(Me.ListBox1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.ListBox2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.nudTypeCode, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.nudCalcMethod, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 
     End Sub

@@ -25,7 +25,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub ListBox1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.ValueChanged
+    Private Sub nudTypeCode_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nudTypeCode.ValueChanged
 
     End Sub
 
@@ -45,7 +45,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub ListBox2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox2.ValueChanged
+    Private Sub nudCalcMethod_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nudCalcMethod.ValueChanged
 
     End Sub
 
@@ -90,11 +90,11 @@ Public Class Form1
         ' Each assignment raises that box's TextChanged check again.
         txtReference.Text = Format(CInt(txtReference.Text), "000000")
         ' The designer limits this control to 1 to 6, so one digit always fits.
-        ListBox1.Text = Format(CInt(ListBox1.Text), "0")
+        nudTypeCode.Text = Format(CInt(nudTypeCode.Text), "0")
         txtWeight.Text = Format(CInt(txtWeight.Text), "0000")
         txtQuantity.Text = Format(CInt(txtQuantity.Text), "0000")
         ' The designer limits this control to 1 to 2.
-        ListBox2.Text = Format(CInt(ListBox2.Text), "0")
+        nudCalcMethod.Text = Format(CInt(nudCalcMethod.Text), "0")
         txtBuying.Text = Format(CDec(txtBuying.Text), "0000.##")
         txtSale.Text = Format(CDec(txtSale.Text), "0000.##")
 

@@ -35,11 +35,11 @@ Public Class PurchaseWindowTests
             Assert.Equal("Enter numeric values only", Message(Answer(Sub() form.BtnPurchase.PerformClick())))
             Assert.Equal("42", form.txtReference.Text)
             form.txtSale.Text = "1234"
-            form.ListBox2.Value = 2
+            form.nudCalcMethod.Value = 2
             form.BtnPurchase.PerformClick()
             Assert.Equal({"000042", "1", "0012", "0007", "2", "0003.5", "1234"},
-                         {form.txtReference.Text, form.ListBox1.Text, form.txtWeight.Text, form.txtQuantity.Text,
-                          form.ListBox2.Text, form.txtBuying.Text, form.txtSale.Text})
+                         {form.txtReference.Text, form.nudTypeCode.Text, form.txtWeight.Text, form.txtQuantity.Text,
+                          form.nudCalcMethod.Text, form.txtBuying.Text, form.txtSale.Text})
         End Using
     End Sub
 
