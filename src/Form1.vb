@@ -11,7 +11,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub SaleForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
 
@@ -50,7 +50,7 @@ Public Class Form1
     End Sub
 
 
-    Private Sub txtBuyPrice_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtBuying.TextChanged
+    Private Sub txtBuying_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtBuying.TextChanged
 
         If IsNumeric(txtBuying.Text) = False Then
             MsgBox("Enter numeric values only")
