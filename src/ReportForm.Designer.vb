@@ -18,16 +18,16 @@ Partial Class ReportForm
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     Friend WithEvents MainMenu1 As System.Windows.Forms.MainMenu
-    Friend WithEvents MenuItem1 As System.Windows.Forms.MenuItem
-    Friend WithEvents MenuItem2 As System.Windows.Forms.MenuItem
-    Friend WithEvents MenuItem3 As System.Windows.Forms.MenuItem
-    Friend WithEvents MenuItem4 As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuFile As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuSave As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuPrintPreview As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuPrint As System.Windows.Forms.MenuItem
     Friend WithEvents RichTextBox1 As System.Windows.Forms.RichTextBox
     Friend WithEvents VScrollBar1 As System.Windows.Forms.VScrollBar
     Friend WithEvents LblHeader As System.Windows.Forms.Label
     Friend WithEvents LblDateTime As System.Windows.Forms.Label
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
-    Friend WithEvents MenuItem5 As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuExit As System.Windows.Forms.MenuItem
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
     Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
     Friend WithEvents PrintPreviewDialog1 As System.Windows.Forms.PrintPreviewDialog
@@ -37,11 +37,11 @@ Partial Class ReportForm
         Me.components = New System.ComponentModel.Container
         Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(ReportForm))
         Me.MainMenu1 = New System.Windows.Forms.MainMenu
-        Me.MenuItem1 = New System.Windows.Forms.MenuItem
-        Me.MenuItem2 = New System.Windows.Forms.MenuItem
-        Me.MenuItem3 = New System.Windows.Forms.MenuItem
-        Me.MenuItem4 = New System.Windows.Forms.MenuItem
-        Me.MenuItem5 = New System.Windows.Forms.MenuItem
+        Me.mnuFile = New System.Windows.Forms.MenuItem
+        Me.mnuSave = New System.Windows.Forms.MenuItem
+        Me.mnuPrintPreview = New System.Windows.Forms.MenuItem
+        Me.mnuPrint = New System.Windows.Forms.MenuItem
+        Me.mnuExit = New System.Windows.Forms.MenuItem
         Me.RichTextBox1 = New System.Windows.Forms.RichTextBox
         Me.VScrollBar1 = New System.Windows.Forms.VScrollBar
         Me.LblHeader = New System.Windows.Forms.Label
@@ -56,33 +56,33 @@ Partial Class ReportForm
         '
         'MainMenu1
         '
-        Me.MainMenu1.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuItem1})
+        Me.MainMenu1.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuFile})
         '
-        'MenuItem1
+        'mnuFile
         '
-        Me.MenuItem1.Index = 0
-        Me.MenuItem1.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuItem2, Me.MenuItem3, Me.MenuItem4, Me.MenuItem5})
-        Me.MenuItem1.Text = "&File"
+        Me.mnuFile.Index = 0
+        Me.mnuFile.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuSave, Me.mnuPrintPreview, Me.mnuPrint, Me.mnuExit})
+        Me.mnuFile.Text = "&File"
         '
-        'MenuItem2
+        'mnuSave
         '
-        Me.MenuItem2.Index = 0
-        Me.MenuItem2.Text = "&Save"
+        Me.mnuSave.Index = 0
+        Me.mnuSave.Text = "&Save"
         '
-        'MenuItem3
+        'mnuPrintPreview
         '
-        Me.MenuItem3.Index = 1
-        Me.MenuItem3.Text = "Print Pre&view"
+        Me.mnuPrintPreview.Index = 1
+        Me.mnuPrintPreview.Text = "Print Pre&view"
         '
-        'MenuItem4
+        'mnuPrint
         '
-        Me.MenuItem4.Index = 2
-        Me.MenuItem4.Text = "&Print..."
+        Me.mnuPrint.Index = 2
+        Me.mnuPrint.Text = "&Print..."
         '
-        'MenuItem5
+        'mnuExit
         '
-        Me.MenuItem5.Index = 3
-        Me.MenuItem5.Text = "E&xit"
+        Me.mnuExit.Index = 3
+        Me.mnuExit.Text = "E&xit"
         '
         'RichTextBox1
         '

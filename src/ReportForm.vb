@@ -28,11 +28,11 @@ Partial Public Class ReportForm
     ''' <summary>
     ''' End stops the program at once, so closing events on open forms are not raised.
     ''' </summary>
-    Private Sub MenuItem5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem5.Click
+    Private Sub mnuExit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuExit.Click
         End
     End Sub
 
-    Private Sub MenuItem4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem4.Click
+    Private Sub mnuPrint_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuPrint.Click
         Try
             PrintDocument1.DefaultPageSettings = PrintPageSettings
             StringToPrint = Me.RichTextBox1.Text
@@ -71,7 +71,7 @@ Partial Public Class ReportForm
         End If
     End Sub
 
-    Private Sub MenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem3.Click
+    Private Sub mnuPrintPreview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPrintPreview.Click
         Try
             PrintDocument1.DefaultPageSettings = PrintPageSettings
             StringToPrint = Me.RichTextBox1.Text
@@ -91,7 +91,7 @@ Partial Public Class ReportForm
 
     End Sub
 
-    Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
+    Private Sub mnuSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSave.Click
         SaveFileDialog1.ShowDialog()
     End Sub
 End Class

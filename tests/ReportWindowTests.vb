@@ -25,7 +25,7 @@ Public Class ReportWindowTests
     Public Sub PrintPreviewRendersAShortReportOnOnePage()
         OpenReport(Sub(report)
                        report.RichTextBox1.Text = "Apples 12" & vbLf & "Pears 4"
-                       Answer(Sub() report.MenuItem3.PerformClick(),
+                       Answer(Sub() report.mnuPrintPreview.PerformClick(),
                               Sub(preview)
                                   Assert.Same(report.PrintPreviewDialog1, preview)
                                   Assert.Equal(1, Pages(report.PrintDocument1))
@@ -38,7 +38,7 @@ Public Class ReportWindowTests
     Public Sub PrintRendersALongReportOnTwoPagesEachTime()
         OpenReport(Sub(report)
                        report.RichTextBox1.Text = String.Join(vbLf, Enumerable.Range(1, 70).Select(Function(i) "Line " & i))
-                       Answer(Sub() report.MenuItem4.PerformClick(),
+                       Answer(Sub() report.mnuPrint.PerformClick(),
                               Sub(preview)
                                   Assert.Same(report.PrintPreviewDialog1, preview)
                                   Assert.Equal(2, Pages(report.PrintDocument1))
@@ -52,9 +52,9 @@ Public Class ReportWindowTests
         Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".txt")
         OpenReport(Sub(report)
                        report.RichTextBox1.Text = "Apples 12" & vbLf & "Pears 4"
-                       Answer(Sub() report.MenuItem2.PerformClick(), Sub(dialog) GiveName(dialog, path, dialog.CancelButton))
+                       Answer(Sub() report.mnuSave.PerformClick(), Sub(dialog) GiveName(dialog, path, dialog.CancelButton))
                        Assert.False(File.Exists(path))
-                       Answer(Sub() report.MenuItem2.PerformClick(), Sub(dialog) GiveName(dialog, path, dialog.AcceptButton))
+                       Answer(Sub() report.mnuSave.PerformClick(), Sub(dialog) GiveName(dialog, path, dialog.AcceptButton))
                    End Sub)
         Assert.Equal({"Apples 12", "Pears 4"}, File.ReadAllLines(path))
         File.Delete(path)
